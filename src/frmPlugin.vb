@@ -75,4 +75,58 @@ Partial Public Class frmPlugin
     ''' </summary>
     Private Const StdSuryo As Integer = 1
 
+    Private Sub frmPlugin_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        For Each cmb In {cmbSewayaku, cmbFutsuSagyoin, cmbBackhoe, cmbBulldozer}
+            FillList(cmb, ItemLineItems())
+        Next
+        FillList(cmbConstructionMethod, SettingRows("ConstructionMethod"))
+        FillList(cmbE, SettingRows("E"))
+        FillList(cmbD, SettingRows("D"))
+        For Each cmb In {cmbConstructionMethod, cmbE, cmbD}
+            cmb.SelectedIndex = 0
+        Next
+        ShowStep()
+    End Sub
+
+    ''' <summary>The line items of the construction item being worked on, in SortID order.</summary>
+    Private Function ItemLineItems() As DataView
+        Return New DataView(SekoLineItem, "SekoItemID = " & SekoItemID, "SortID", DataViewRowState.CurrentRows)
+    End Function
+
+    Private Function SettingRows(settingName As String) As DataView
+        Return New DataView(SettingValue, "SettingName = '" & settingName & "'", "", DataViewRowState.CurrentRows)
+    End Function
+
+    Private Shared Sub FillList(cmb As ucComboBox, rows As DataView)
+        cmb.DisplayMember = "Name"
+        For Each row As DataRowView In rows
+            cmb.Items.Add(row)
+        Next
+    End Sub
+
+    Private Sub btnNext_Click(sender As Object, e As EventArgs) Handles btnNext.Click
+        tabStep.SelectedIndex += 1
+    End Sub
+
+    Private Sub btnBack_Click(sender As Object, e As EventArgs) Handles btnBack.Click
+        tabStep.SelectedIndex -= 1
+    End Sub
+
+    Private Sub tabStep_SelectedIndexChanged(sender As Object, e As EventArgs) Handles tabStep.SelectedIndexChanged
+        ShowStep()
+    End Sub
+
+    ''' <summary>Sets the step labels and buttons from the page shown.</summary>
+    Private Sub ShowStep()
+        Dim stepIndex = tabStep.SelectedIndex
+        Dim lastStep = tabStep.TabPages.IndexOf(tabShowGeid)
+        Dim labels = {lblStep1, lblStep2, lblStep3, lblStep4, lblStep5}
+        For i = 0 To labels.Length - 1
+            labels(i).Font = New Font(labels(i).Font, If(i = stepIndex, FontStyle.Bold, FontStyle.Regular))
+        Next
+        btnBack.Enabled = stepIndex > 0
+        btnNext.Enabled = stepIndex < lastStep
+        btnOK.Enabled = stepIndex = lastStep
+    End Sub
+
 End Class
