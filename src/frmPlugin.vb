@@ -129,4 +129,55 @@ Partial Public Class frmPlugin
         btnOK.Enabled = stepIndex = lastStep
     End Sub
 
+    Private Sub Input_Changed(sender As Object, e As EventArgs) Handles cmbConstructionMethod.SelectedIndexChanged,
+            cmbE.SelectedIndexChanged, cmbD.SelectedIndexChanged, numA.TextChanged, numB.TextChanged,
+            numCa.TextChanged, numCb.TextChanged, numCc.TextChanged, numF.TextChanged
+        Calculate()
+    End Sub
+
+    ''' <summary>Works out the 数量計算 page by the formulas printed on its labels.</summary>
+    Private Sub Calculate()
+        numTR1.Value = SettingOf(cmbConstructionMethod, "Value1")
+        numTR2.Value = SettingOf(cmbConstructionMethod, "Value2")
+        numC.Value = numCa.Value + 2 * numCb.Value + 3 * numCc.Value
+        numD_TD.Value = SettingOf(cmbD, "Value1")
+        numD_TB.Value = SettingOf(cmbD, "Value2")
+        Dim A = numA.Value, B = numB.Value, C = numC.Value, E = SettingOf(cmbE, "Value1"), F = numF.Value
+
+        Dim D = numD_TD.Value
+        numTDt1.Value = 9.2D * A + 113.8D * B + D + 1.0D * F - 8.5D
+        numTDt2.Value = 5.5D * A + 55.5D * B + D + 1.1D * F - 13.8D
+        numTDt3.Value = 3.8D * A + F - 5.0D
+        numTDt4.Value = -5.9D * A + 16.7D
+        numTDt5.Value = 1070.0D * A * B + 6.9D * C + D + 1.7D * E + 1.6D
+        numTDt6.Value = -2.4D * A + 3.0D * E + 2.4D
+        numTDt7.Value = -7.6D * A + 2.5D * E + 13.5D
+
+        D = numD_TB.Value
+        numTBt1.Value = -7.7D * A + 115.3D * B + D + 0.9D * F - 0.9D
+        numTBt2.Value = -23.5D * A + 24.3D * B + D + 0.1D * F + 19.2D
+        numTBt3.Value = -6.6D * A + 0.3D * F + 1.2D
+        numTBt4.Value = -2.4D * A + 1.5D
+        numTBt5.Value = 270.0D * A * B + D + 4.6D
+        numTBt6.Value = -2.3D * A + 2.2D
+        numTBt7.Value = -3.4D * A + 4.6D
+
+        ' The first method (順送り工法) strips, returns and levels the topsoil in one pass (t1); the
+        ' second (はぎ取り戻し工法) does it in the steps t2 to t4.
+        If cmbConstructionMethod.SelectedIndex = 1 Then
+            numTD.Value = numTDt2.Value + numTDt3.Value + numTDt4.Value + numTDt5.Value + numTDt6.Value + numTDt7.Value
+            numTB.Value = numTBt2.Value + numTBt3.Value + numTBt4.Value + numTBt5.Value + numTBt6.Value + numTBt7.Value
+        Else
+            numTD.Value = numTDt1.Value + numTDt5.Value + numTDt6.Value + numTDt7.Value
+            numTB.Value = numTBt1.Value + numTBt5.Value + numTBt6.Value + numTBt7.Value
+        End If
+    End Sub
+
+    ''' <summary>A column of the setting row chosen in a combo box; 0 while none is chosen.</summary>
+    Private Shared Function SettingOf(cmb As ucComboBox, column As String) As Decimal
+        Dim row = TryCast(cmb.SelectedItem, DataRowView)
+        If row Is Nothing Then Return 0
+        Return CDec(row(column))
+    End Function
+
 End Class

@@ -71,4 +71,56 @@ Public Class FrmPluginTests
         Assert.Equal(stepIndex = 4, form.btnOK.Enabled)
     End Sub
 
+    ''' <summary>Types the inputs of the 数量計算 page as a user would; C comes to 1.7.</summary>
+    Private Shared Sub TypeInputs(form As frmPlugin)
+        form.numA.Text = "0.3"
+        form.numB.Text = "0.005"
+        form.numCa.Text = "0.5"
+        form.numCb.Text = "0.3"
+        form.numCc.Text = "0.2"
+        form.numF.Text = "15"
+    End Sub
+
+    <Fact>
+    Public Sub CalculatesByTheLabelsFormulasWithTheFirstMethod()
+        Using form = OpenForm()
+            form.cmbE.SelectedIndex = 1
+            TypeInputs(form)
+            Assert.Equal({0.4D, 2.1D, 1.7D, 0.5D, 0.3D},
+                         {form.numTR1.Value, form.numTR2.Value, form.numC.Value, form.numD_TD.Value, form.numD_TB.Value})
+            Assert.Equal({10.329D, 5.1275D, 11.14D, 14.93D, 17.135D, 4.68D, 13.72D},
+                         {form.numTDt1.Value, form.numTDt2.Value, form.numTDt3.Value, form.numTDt4.Value,
+                          form.numTDt5.Value, form.numTDt6.Value, form.numTDt7.Value})
+            Assert.Equal({11.1665D, 14.0715D, 3.72D, 0.78D, 5.305D, 1.51D, 3.58D},
+                         {form.numTBt1.Value, form.numTBt2.Value, form.numTBt3.Value, form.numTBt4.Value,
+                          form.numTBt5.Value, form.numTBt6.Value, form.numTBt7.Value})
+            Assert.Equal(45.864D, form.numTD.Value)
+            Assert.Equal(21.5615D, form.numTB.Value)
+            Assert.Equal("45.86", form.numTD.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheSecondMethodSumsTheStripAndReturnSteps()
+        Using form = OpenForm()
+            form.cmbE.SelectedIndex = 1
+            TypeInputs(form)
+            form.cmbConstructionMethod.SelectedIndex = 1
+            Assert.Equal({0.6D, 2.9D}, {form.numTR1.Value, form.numTR2.Value})
+            Assert.Equal(66.7325D, form.numTD.Value)
+            Assert.Equal(28.9665D, form.numTB.Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnotherObstacleOptionMovesBothMachinesD()
+        Using form = OpenForm()
+            TypeInputs(form)
+            form.cmbD.SelectedIndex = 1
+            Assert.Equal({2.0D, 1.2D}, {form.numD_TD.Value, form.numD_TB.Value})
+            Assert.Equal(11.829D, form.numTDt1.Value)
+            Assert.Equal(12.0665D, form.numTBt1.Value)
+        End Using
+    End Sub
+
 End Class
