@@ -88,7 +88,11 @@ Partial Public Class frmPlugin
         ShowStep()
     End Sub
 
-    ''' <summary>The line items of the construction item being worked on, in SortID order.</summary>
+    ''' <summary>
+    ''' The line items of the construction item being worked on, in SortID order. The matching
+    ''' combo boxes list them in this order and SekoLineItemEditTable is made from it, so an item's
+    ''' index in a combo box is the index of its row in the table.
+    ''' </summary>
     Private Function ItemLineItems() As DataView
         Return New DataView(SekoLineItem, "SekoItemID = " & SekoItemID, "SortID", DataViewRowState.CurrentRows)
     End Function
@@ -116,7 +120,10 @@ Partial Public Class frmPlugin
         ShowStep()
     End Sub
 
-    ''' <summary>Sets the step labels and buttons from the page shown.</summary>
+    ''' <summary>
+    ''' Sets the step labels and buttons from the page shown; on the last step page the quantities
+    ''' are reflected into the line items.
+    ''' </summary>
     Private Sub ShowStep()
         Dim stepIndex = tabStep.SelectedIndex
         Dim lastStep = tabStep.TabPages.IndexOf(tabShowGeid)
@@ -127,6 +134,7 @@ Partial Public Class frmPlugin
         btnBack.Enabled = stepIndex > 0
         btnNext.Enabled = stepIndex < lastStep
         btnOK.Enabled = stepIndex = lastStep
+        If stepIndex = lastStep Then ReflectQuantities()
     End Sub
 
     Private Sub Input_Changed(sender As Object, e As EventArgs) Handles cmbConstructionMethod.SelectedIndexChanged,
@@ -179,5 +187,22 @@ Partial Public Class frmPlugin
         If row Is Nothing Then Return 0
         Return CDec(row(column))
     End Function
+
+    ''' <summary>
+    ''' Makes SekoLineItemEditTable afresh from the item's line items and sets the quantity of each
+    ''' matched one; a role left unmatched changes no row.
+    ''' </summary>
+    Private Sub ReflectQuantities()
+        SekoLineItemEditTable = ItemLineItems().ToTable()
+        SetSuryo(cmbSewayaku, numTR1.Value)
+        SetSuryo(cmbFutsuSagyoin, numTR2.Value)
+        SetSuryo(cmbBackhoe, numTB.Value)
+        SetSuryo(cmbBulldozer, numTD.Value)
+        grdSekoLineItem.DataSource = SekoLineItemEditTable
+    End Sub
+
+    Private Sub SetSuryo(cmb As ucComboBox, suryo As Decimal)
+        If cmb.SelectedIndex >= 0 Then SekoLineItemEditTable.Rows(cmb.SelectedIndex)("Suryo") = suryo
+    End Sub
 
 End Class

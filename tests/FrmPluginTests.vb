@@ -4,12 +4,17 @@
 
 Public Class FrmPluginTests
 
-    ''' <summary>A plug-in given the example host's tables, shown as a non-modal window.</summary>
-    Private Shared Function OpenForm() As frmPlugin
-        Dim form As New frmPlugin With {
+    ''' <summary>A plug-in with the fields that the example host sets.</summary>
+    Private Shared Function NewForm() As frmPlugin
+        Return New frmPlugin With {
             .SekoItemID = SampleTables.OpenedItemID,
             .SekoLineItem = SampleTables.SekoLineItem(),
             .SettingValue = SampleTables.SettingValue()}
+    End Function
+
+    ''' <summary>A new plug-in, shown as a non-modal window.</summary>
+    Private Shared Function OpenForm() As frmPlugin
+        Dim form = NewForm()
         form.Show()
         Return form
     End Function
@@ -120,6 +125,86 @@ Public Class FrmPluginTests
             Assert.Equal({2.0D, 1.2D}, {form.numD_TD.Value, form.numD_TB.Value})
             Assert.Equal(11.829D, form.numTDt1.Value)
             Assert.Equal(12.0665D, form.numTBt1.Value)
+        End Using
+    End Sub
+
+    ''' <summary>Matches the roles to the line items at these combo indexes; -1 leaves a role unmatched.</summary>
+    Private Shared Sub Match(form As frmPlugin, sewayaku As Integer, futsuSagyoin As Integer, backhoe As Integer, bulldozer As Integer)
+        form.cmbSewayaku.SelectedIndex = sewayaku
+        form.cmbFutsuSagyoin.SelectedIndex = futsuSagyoin
+        form.cmbBackhoe.SelectedIndex = backhoe
+        form.cmbBulldozer.SelectedIndex = bulldozer
+    End Sub
+
+    Private Shared Sub GoToLastStep(form As frmPlugin)
+        For i = 1 To 4
+            form.btnNext.PerformClick()
+        Next
+    End Sub
+
+    Private Shared Function Quantities(table As DataTable) As Decimal()
+        Return table.Rows.Cast(Of DataRow)().Select(Function(row) CDec(row("Suryo"))).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub ReflectsTheQuantitiesIntoTheMatchedLineItems()
+        Using form = OpenForm()
+            Match(form, 0, 1, 2, 3)
+            TypeInputs(form)
+            GoToLastStep(form)
+            Dim table = form.SekoLineItemEditTable
+            Assert.Same(table, form.grdSekoLineItem.DataSource)
+            Assert.Equal({101, 102, 103, 104, 105}, table.Rows.Cast(Of DataRow)().Select(Function(row) CInt(row("SekoLineItemID"))))
+            Assert.Equal({0.4D, 2.1D, 21.5615D, 38.664D, 1.5D}, Quantities(table))
+            Assert.Equal("h", table.Rows(2)("Unit"))
+
+            form.btnBack.PerformClick()
+            form.numF.Text = "16"
+            form.btnNext.PerformClick()
+            Assert.Equal({0.4D, 2.1D, 22.4615D, 39.664D, 1.5D}, Quantities(form.SekoLineItemEditTable))
+            Assert.Equal(Quantities(SampleTables.SekoLineItem()), Quantities(form.SekoLineItem))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnUnmatchedRoleChangesNoRow()
+        Using form = OpenForm()
+            Match(form, -1, 1, -1, 3)
+            TypeInputs(form)
+            GoToLastStep(form)
+            Assert.Equal({0D, 2.1D, 0D, 38.664D, 1.5D}, Quantities(form.SekoLineItemEditTable))
+        End Using
+    End Sub
+
+    ''' <summary>Shows the plug-in as the host does, clicks through it, and returns ShowDialog's answer.</summary>
+    Private Shared Function ShowDialogAndClick(form As frmPlugin, clicks As Action) As DialogResult
+        AddHandler form.Shown,
+            Sub()
+                clicks()
+                ' A click that failed to close the dialog must fail the test, not hang it.
+                If form.DialogResult = DialogResult.None Then form.Close()
+            End Sub
+        Return form.ShowDialog()
+    End Function
+
+    <Fact>
+    Public Sub RegisterClosesWithOKAndHandsBackTheTable()
+        Using form = NewForm()
+            Dim result = ShowDialogAndClick(form,
+                Sub()
+                    Match(form, 0, -1, -1, -1)
+                    GoToLastStep(form)
+                    form.btnOK.PerformClick()
+                End Sub)
+            Assert.Equal(DialogResult.OK, result)
+            Assert.Equal({0.4D, 0D, 0D, 0D, 1.5D}, Quantities(form.SekoLineItemEditTable))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CancelClosesWithCancel()
+        Using form = NewForm()
+            Assert.Equal(DialogResult.Cancel, ShowDialogAndClick(form, Sub() form.btnCancel.PerformClick()))
         End Using
     End Sub
 
