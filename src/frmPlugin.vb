@@ -76,8 +76,9 @@ Partial Public Class frmPlugin
     Private Const StdSuryo As Integer = 1
 
     Private Sub frmPlugin_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim lineItems = ItemLineItems()
         For Each cmb In {cmbSewayaku, cmbFutsuSagyoin, cmbBackhoe, cmbBulldozer}
-            FillList(cmb, ItemLineItems())
+            FillList(cmb, lineItems)
         Next
         FillList(cmbConstructionMethod, SettingRows("ConstructionMethod"))
         FillList(cmbE, SettingRows("E"))
