@@ -157,6 +157,14 @@ Public Class FrmPluginTests
             Assert.Equal({101, 102, 103, 104, 105}, table.Rows.Cast(Of DataRow)().Select(Function(row) CInt(row("SekoLineItemID"))))
             Assert.Equal({0.4D, 2.1D, 21.5615D, 38.664D, 1.5D}, Quantities(table))
             Assert.Equal("h", table.Rows(2)("Unit"))
+            ' The page only shows the line items: it offers no blank row to add, and Delete on a
+            ' selected row removes nothing from the table that the host reads.
+            Dim grid = form.grdSekoLineItem
+            Assert.Equal(table.Rows.Count, grid.Rows.Count)
+            grid.CurrentCell = grid.Rows(3).Cells(0)
+            grid.Rows(3).Selected = True
+            GetType(DataGridView).GetMethod("ProcessDeleteKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {Keys.Delete})
+            Assert.Equal(5, table.Rows.Count)
 
             form.btnBack.PerformClick()
             form.numF.Text = "16"

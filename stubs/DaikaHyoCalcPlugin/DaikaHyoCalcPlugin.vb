@@ -161,9 +161,14 @@ Namespace DaikaHyoCalcPlugin
         End Sub
     End Class
 
-    ''' <summary>A grid that shows the rows of its DataSource.</summary>
+    ''' <summary>A grid that shows the rows of its DataSource; the user adds and deletes none.</summary>
     Public Class ucGridEx
         Inherits DataGridView
+
+        Public Sub New()
+            AllowUserToAddRows = False
+            AllowUserToDeleteRows = False
+        End Sub
 
         Public Property AlternatingColors As Boolean
         Public Property ColumnAutoResize As Boolean
