@@ -40,7 +40,7 @@ Partial Public Class frmPlugin
     Friend WithEvents Label20 As System.Windows.Forms.Label
     Friend WithEvents Label21 As System.Windows.Forms.Label
     Friend WithEvents UcGroupBox13 As DaikaHyoCalcPlugin.ucGroupBox
-    Friend WithEvents tabShowGeid As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents tabShowGrid As Janus.Windows.UI.Tab.UITabPage
     Friend WithEvents UcGroupBox16 As DaikaHyoCalcPlugin.ucGroupBox
     Friend WithEvents grdSekoLineItem As DaikaHyoCalcPlugin.ucGridEx
     Friend WithEvents UiTabPage2 As Janus.Windows.UI.Tab.UITabPage

@@ -118,7 +118,7 @@ Partial Class frmPlugin
         Me.cmbConstructionMethod = New DaikaHyoCalcPlugin.ucComboBox
         Me.cmbD = New DaikaHyoCalcPlugin.ucComboBox
         Me.Label29 = New System.Windows.Forms.Label
-        Me.tabShowGeid = New Janus.Windows.UI.Tab.UITabPage
+        Me.tabShowGrid = New Janus.Windows.UI.Tab.UITabPage
         Me.UcGroupBox16 = New DaikaHyoCalcPlugin.ucGroupBox
         Me.grdSekoLineItem = New DaikaHyoCalcPlugin.ucGridEx
         Me.UiTabPage2 = New Janus.Windows.UI.Tab.UITabPage
@@ -163,7 +163,7 @@ Partial Class frmPlugin
         Me.Panel4.SuspendLayout()
         CType(Me.UcGroupBox2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.UcGroupBox2.SuspendLayout()
-        Me.tabShowGeid.SuspendLayout()
+        Me.tabShowGrid.SuspendLayout()
         CType(Me.UcGroupBox16, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.UcGroupBox16.SuspendLayout()
         CType(Me.grdSekoLineItem, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -204,7 +204,7 @@ Partial Class frmPlugin
         Me.tabStep.Office2007ColorScheme = Janus.Windows.UI.Office2007ColorScheme.Default
         Me.tabStep.Size = New System.Drawing.Size(534, 523)
         Me.tabStep.TabIndex = 4
-        Me.tabStep.TabPages.AddRange(New Janus.Windows.UI.Tab.UITabPage() {Me.tabJinkenhi, Me.tabZairyohi, Me.tabUntentanka, Me.tabCalc, Me.tabShowGeid, Me.UiTabPage2})
+        Me.tabStep.TabPages.AddRange(New Janus.Windows.UI.Tab.UITabPage() {Me.tabJinkenhi, Me.tabZairyohi, Me.tabUntentanka, Me.tabCalc, Me.tabShowGrid, Me.UiTabPage2})
         Me.tabStep.VisualStyle = Janus.Windows.UI.Tab.TabVisualStyle.Office2003
         '
         'tabJinkenhi
@@ -1638,13 +1638,13 @@ Partial Class frmPlugin
         Me.Label29.TabIndex = 28
         Me.Label29.Text = "D:障害物状況による時間"
         '
-        'tabShowGeid
+        'tabShowGrid
         '
-        Me.tabShowGeid.Controls.Add(Me.UcGroupBox16)
-        Me.tabShowGeid.Location = New System.Drawing.Point(1, 20)
-        Me.tabShowGeid.Name = "tabShowGeid"
-        Me.tabShowGeid.Size = New System.Drawing.Size(524, 384)
-        Me.tabShowGeid.Text = "数量反映"
+        Me.tabShowGrid.Controls.Add(Me.UcGroupBox16)
+        Me.tabShowGrid.Location = New System.Drawing.Point(1, 20)
+        Me.tabShowGrid.Name = "tabShowGrid"
+        Me.tabShowGrid.Size = New System.Drawing.Size(524, 384)
+        Me.tabShowGrid.Text = "数量反映"
         '
         'UcGroupBox16
         '
@@ -2045,7 +2045,7 @@ Partial Class frmPlugin
         CType(Me.UcGroupBox2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.UcGroupBox2.ResumeLayout(False)
         Me.UcGroupBox2.PerformLayout()
-        Me.tabShowGeid.ResumeLayout(False)
+        Me.tabShowGrid.ResumeLayout(False)
         CType(Me.UcGroupBox16, System.ComponentModel.ISupportInitialize).EndInit()
         Me.UcGroupBox16.ResumeLayout(False)
         CType(Me.grdSekoLineItem, System.ComponentModel.ISupportInitialize).EndInit()

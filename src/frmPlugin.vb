@@ -127,7 +127,7 @@ Partial Public Class frmPlugin
     ''' </summary>
     Private Sub ShowStep()
         Dim stepIndex = tabStep.SelectedIndex
-        Dim lastStep = tabStep.TabPages.IndexOf(tabShowGeid)
+        Dim lastStep = tabStep.TabPages.IndexOf(tabShowGrid)
         Dim labels = {lblStep1, lblStep2, lblStep3, lblStep4, lblStep5}
         For i = 0 To labels.Length - 1
             labels(i).Font = New Font(labels(i).Font, If(i = stepIndex, FontStyle.Bold, FontStyle.Regular))

@@ -65,7 +65,7 @@ Public Class FrmPluginTests
 
     ''' <summary>The page shown, the bold step label and the buttons of step stepIndex (0 to 4).</summary>
     Private Shared Sub AssertStep(form As frmPlugin, stepIndex As Integer)
-        Dim pages = {form.tabJinkenhi, form.tabZairyohi, form.tabUntentanka, form.tabCalc, form.tabShowGeid}
+        Dim pages = {form.tabJinkenhi, form.tabZairyohi, form.tabUntentanka, form.tabCalc, form.tabShowGrid}
         Dim labels = {form.lblStep1, form.lblStep2, form.lblStep3, form.lblStep4, form.lblStep5}
         Assert.Same(pages(stepIndex), form.tabStep.SelectedTab)
         For i = 0 To 4
